@@ -12,7 +12,6 @@ Namespace Mono.WebKit
     Public Class Engine
         Private ReadOnly nav As Navigation
         Private ReadOnly doc As New Document()
-        Private context As SynchronizationContext
         Private control As SWF.WebBrowser
         ' Counts the loads begun or stopped; a fetch completes only if no other load came after it.
         Private serial As Integer
@@ -26,7 +25,6 @@ Namespace Mono.WebKit
         End Sub
 
         Public Function Load(ByVal handle As IntPtr, ByVal width As Integer, ByVal height As Integer) As Boolean
-            context = SynchronizationContext.Current
             ' The control calls Load from its constructor, so this handler comes before any of the
             ' program's.
             control = CType(SWF.Control.FromHandle(handle), SWF.WebBrowser)
@@ -57,7 +55,10 @@ Namespace Mono.WebKit
             End Get
         End Property
 
-        ''' <summary>Starts loading an address; the load completes after this returns.</summary>
+        ''' <summary>
+        ''' Starts loading an address. The load completes after this returns, on the control's own
+        ''' thread (Mono's WindowsFormsSynchronizationContext posts to the first UI thread only).
+        ''' </summary>
         Friend Sub Open(ByVal address As String)
             Dim started As New LoadStartedEventArgs(address, "")
             RaiseEvent LoadStarted(Me, started)
@@ -66,7 +67,7 @@ Namespace Mono.WebKit
             Dim mine As Integer = serial
             ThreadPool.QueueUserWorkItem(Sub(state)
                                              Dim html As String = Fetch(address)
-                                             context.Post(Sub(s) Finish(mine, address, html), Nothing)
+                                             control.BeginInvoke(New Action(Sub() Finish(mine, address, html)))
                                          End Sub)
         End Sub
 
