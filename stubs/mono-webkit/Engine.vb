@@ -49,12 +49,6 @@ Namespace Mono.WebKit
             End Get
         End Property
 
-        Public ReadOnly Property Initialized() As Boolean
-            Get
-                Return True
-            End Get
-        End Property
-
         ''' <summary>
         ''' Starts loading an address. The load completes after this returns, on the control's own
         ''' thread (Mono's WindowsFormsSynchronizationContext posts to the first UI thread only).
