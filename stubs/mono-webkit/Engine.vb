@@ -28,6 +28,9 @@ Namespace Mono.WebKit
             ' The control calls Load from its constructor, so this handler comes before any of the
             ' program's.
             control = CType(SWF.Control.FromHandle(handle), SWF.WebBrowser)
+            ' A control that is never disposed (a removed tab) would be finalized at exit, and Mono
+            ' cannot call IWebBrowser.Shutdown through this engine's proxy from the finalizer.
+            GC.SuppressFinalize(control)
             AddHandler control.DocumentCompleted, AddressOf ReadDocument
             Return True
         End Function
