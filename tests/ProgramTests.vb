@@ -27,6 +27,7 @@ End Class
 Public Class ExitTests
     <Fact>
     Public Sub ExitClosesWindowAndSavesSettings()
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N")))
         Dim stored As String = "http://www.saved.test/" & Guid.NewGuid().ToString("N")
         Dim shutdown As Boolean = False
         UI.Run(Sub()
@@ -35,7 +36,7 @@ Public Class ExitTests
                    UI.Later(Sub()
                                 f = TorroBex.My.MyProject.Forms.Form1
                                 UI.WaitFor(Function() f.Text.EndsWith("- TorroBex"))
-                                TorroBex.My.Settings.HomePage = stored
+                                TorroBex.My.Settings.MyFavorites1 = stored
                                 f.ExitToolStripMenuItem1.PerformClick()
                             End Sub)
                    TorroBex.My.MyProject.Application.Run(New String() {})
@@ -43,6 +44,7 @@ Public Class ExitTests
                End Sub)
         Assert.True(shutdown)
         TorroBex.My.Settings.Reload()
-        Assert.Equal(stored, TorroBex.My.Settings.HomePage)
+        Assert.Equal(stored, TorroBex.My.Settings.MyFavorites1)
+        Assert.Equal("http://www.browser-home.example", TorroBex.My.Settings.HomePage)
     End Sub
 End Class
