@@ -41,17 +41,19 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Runs when any tab's document finishes loading. The title comes from the selected tab's
-    ''' browser, while the address comes from the event itself.
+    ''' Runs when any tab's document finishes loading. The tab that holds the browser takes its
+    ''' title; the window title and the addresses follow only the selected tab's own page, not a
+    ''' background tab or a frame.
     ''' </summary>
     Private Sub Sapphire(ByVal Sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs)
         'When a Website is Visited..
-        Me.TabControl1.SelectedTab.Text = CType(TabControl1.SelectedTab.Controls(0), WebBrowser).DocumentTitle
+        CType(Sender, WebBrowser).Parent.Text = CType(Sender, WebBrowser).DocumentTitle
+        If CType(Sender, WebBrowser).Parent IsNot Me.TabControl1.SelectedTab OrElse e.Url <> CType(Sender, WebBrowser).Url Then Return
         Me.Text = Me.TabControl1.SelectedTab.Text + "- TorroBex"
         ' Keeps the address bar on the loaded address, which is what Button17 saves as the home
         ' page.
         Me.ComboBox1.Text = e.Url.ToString()
-        ' Fav's label always holds the last completed address.
+        ' Fav's label holds the selected tab's last completed address.
         Fav.Label1.Text = e.Url.ToString()
         Me.ToolStripStatusLabel2.Text = e.Url.ToString()
     End Sub

@@ -14,6 +14,24 @@ Public Class BrowsingTests
     End Sub
 
     <Fact>
+    Public Sub BackgroundTabCompletesOnlyItsOwnTab()
+        UI.Run(Sub()
+                   Dim f As TorroBex.Form1 = UI.StartForm1()
+                   Dim address As String = UI.Page("Front")
+                   UI.Go(f, address, "Front")
+                   f.Button6.PerformClick()
+                   f.ComboBox1.Text = "www.back.test/slow"
+                   f.Button1.PerformClick()
+                   f.TabControl1.SelectedIndex = 0
+                   Assert.True(UI.WaitFor(Function() f.TabControl1.TabPages(1).Text = "http://www.back.test/slow"))
+                   Assert.Equal("Front", f.TabControl1.TabPages(0).Text)
+                   Assert.NotEqual("http://www.back.test/slow", f.ComboBox1.Text)
+                   Assert.Equal(address, f.ToolStripStatusLabel2.Text)
+                   Assert.Equal(address, TorroBex.My.MyProject.Forms.Fav.Label1.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub GoAddsWwwOnlyWhereItIsMissing()
         UI.Run(Sub()
                    Dim f As TorroBex.Form1 = UI.StartForm1()
