@@ -111,7 +111,9 @@ Public Class Form1
     End Sub
 
     Private Sub Button7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        ' Needs a selected page. With none, SelectedIndex is -1.
+        ' Needs a selected page, and the only page stays: every other handler reads the browser
+        ' from the selected page.
+        If Me.TabControl1.TabPages.Count = 1 Then Return
         Me.TabControl1.TabPages.RemoveAt(Me.TabControl1.SelectedIndex)
         ' Focus moves to the rightmost page, not to a neighbour of the one just closed.
         Me.TabControl1.SelectTab(TabControl1.TabPages.Count - 1)
@@ -163,6 +165,7 @@ Public Class Form1
     Private Sub RemoveTabToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveTabToolStripMenuItem1.Click
         ' The steps are the same as Button7_Click. The count must drop only after the page is
         ' removed.
+        If Me.TabControl1.TabPages.Count = 1 Then Return
         Me.TabControl1.TabPages.RemoveAt(Me.TabControl1.SelectedIndex)
         Me.TabControl1.SelectTab(TabControl1.TabPages.Count - 1)
         i = i - 1

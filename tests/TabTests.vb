@@ -32,6 +32,12 @@ Public Class TabTests
                    f.Button6.PerformClick()
                    Assert.Equal(2, f.TabControl1.TabPages.Count)
                    Assert.Equal(1, f.TabControl1.SelectedIndex)
+                   f.Button7.PerformClick()
+                   f.Button7.PerformClick()
+                   f.RemoveTabToolStripMenuItem1.PerformClick()
+                   Assert.Equal(1, f.TabControl1.TabPages.Count)
+                   f.Button6.PerformClick()
+                   Assert.Equal("Sapphire Tab1", f.TabControl1.SelectedTab.Text)
                End Sub)
     End Sub
 End Class
