@@ -114,7 +114,9 @@ Public Class Form1
         ' Needs a selected page, and the only page stays: every other handler reads the browser
         ' from the selected page.
         If Me.TabControl1.TabPages.Count = 1 Then Return
+        Dim page As TabPage = Me.TabControl1.SelectedTab
         Me.TabControl1.TabPages.RemoveAt(Me.TabControl1.SelectedIndex)
+        page.Dispose()
         ' Focus moves to the rightmost page, not to a neighbour of the one just closed.
         Me.TabControl1.SelectTab(TabControl1.TabPages.Count - 1)
         ' Keeps i equal to the page count, so the next new page's index and title follow on from
@@ -166,7 +168,9 @@ Public Class Form1
         ' The steps are the same as Button7_Click. The count must drop only after the page is
         ' removed.
         If Me.TabControl1.TabPages.Count = 1 Then Return
+        Dim page As TabPage = Me.TabControl1.SelectedTab
         Me.TabControl1.TabPages.RemoveAt(Me.TabControl1.SelectedIndex)
+        page.Dispose()
         Me.TabControl1.SelectTab(TabControl1.TabPages.Count - 1)
         i = i - 1
     End Sub

@@ -28,8 +28,8 @@ Namespace Mono.WebKit
             ' The control calls Load from its constructor, so this handler comes before any of the
             ' program's.
             control = CType(SWF.Control.FromHandle(handle), SWF.WebBrowser)
-            ' A control that is never disposed (a removed tab) would be finalized at exit, and Mono
-            ' cannot call IWebBrowser.Shutdown through this engine's proxy from the finalizer.
+            ' A control that is never disposed would be finalized at exit, and Mono cannot call
+            ' IWebBrowser.Shutdown through this engine's proxy from the finalizer.
             GC.SuppressFinalize(control)
             AddHandler control.DocumentCompleted, AddressOf ReadDocument
             Return True
@@ -64,7 +64,11 @@ Namespace Mono.WebKit
             Dim mine As Integer = serial
             ThreadPool.QueueUserWorkItem(Sub(state)
                                              Dim html As String = Fetch(address)
-                                             control.BeginInvoke(New Action(Sub() Finish(mine, address, html)))
+                                             Try
+                                                 control.BeginInvoke(New Action(Sub() Finish(mine, address, html)))
+                                             Catch ex As InvalidOperationException
+                                                 ' The control was disposed (its tab closed) during the fetch.
+                                             End Try
                                          End Sub)
         End Sub
 
@@ -85,7 +89,7 @@ Namespace Mono.WebKit
         End Function
 
         Private Sub Finish(ByVal mine As Integer, ByVal address As String, ByVal html As String)
-            If mine <> serial Then Return
+            If mine <> serial OrElse control.IsDisposed Then Return
             Dim title As Match = Regex.Match(html, "<title[^>]*>(.*?)</title>", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             doc.SetPage(address, WebUtility.HtmlDecode(title.Groups(1).Value).Trim())
             RaiseEvent LoadCommited(Me, New LoadCommitedEventArgs(address))
