@@ -101,12 +101,12 @@ Public Class Form1
         ' Both radio buttons sit in GroupBox4, so at most one search runs. If neither is checked,
         ' nothing happens.
         If Me.RadioButton1.Checked = True Then
-            ' The query is inserted as typed, with no encoding. For example, "cats" gives
+            ' The query is escaped, so "&", "#" and "+" stay in it. For example, "cats" gives
             ' ...search?hl=en&q=cats&btnG=Google+Search&meta=.
-            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.google.com/search?hl=en&q=" & Me.ComboBox2.Text & "&btnG=Google+Search&meta=")
+            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.google.com/search?hl=en&q=" & Uri.EscapeDataString(Me.ComboBox2.Text) & "&btnG=Google+Search&meta=")
         End If
         If Me.RadioButton2.Checked = True Then
-            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://en.wikipedia.org/wiki/" & Me.ComboBox2.Text)
+            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://en.wikipedia.org/wiki/" & Uri.EscapeDataString(Me.ComboBox2.Text))
         End If
     End Sub
 
@@ -385,10 +385,10 @@ Public Class Form1
     Private Sub ComboBox2_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox2.KeyPress
         If Asc(e.KeyChar) = 13 Then
             If Me.RadioButton1.Checked = True Then
-                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.google.com/search?hl=en&q=" & Me.ComboBox2.Text & "&btnG=Google+Search&meta=")
+                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.google.com/search?hl=en&q=" & Uri.EscapeDataString(Me.ComboBox2.Text) & "&btnG=Google+Search&meta=")
             End If
             If Me.RadioButton2.Checked = True Then
-                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://en.wikipedia.org/wiki/" & Me.ComboBox2.Text)
+                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://en.wikipedia.org/wiki/" & Uri.EscapeDataString(Me.ComboBox2.Text))
             End If
         End If
     End Sub
