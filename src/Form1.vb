@@ -18,7 +18,7 @@ Public Class Form1
         TabControl1.TabPages.Add(i, "Sapphire Tab" & i)
         ' Selects by index. This lands on the new page only while i equals the number of pages
         ' that existed before the Add.
-        TabControl1.SelectTab(i - 0)
+        TabControl1.SelectTab(i)
 
         Sapphire.Name = "Sapphire"
         ' The local WebBrowser is also named Sapphire and hides the handler method of the same
@@ -67,7 +67,7 @@ Public Class Form1
         ' browser, count, then navigate.
         Dim Sapphire As New WebBrowser
         TabControl1.TabPages.Add(i, "Sapphire Tab" & i)
-        TabControl1.SelectTab(i - 0)
+        TabControl1.SelectTab(i)
         Sapphire.Name = "Sapphire"
         AddHandler Sapphire.DocumentCompleted, AddressOf Me.Sapphire
         Sapphire.Dock = DockStyle.Fill
@@ -154,7 +154,7 @@ Public Class Form1
         ' The steps are the same as Button6_Click.
         Dim Sapphire As New WebBrowser
         TabControl1.TabPages.Add(i, "Sapphire Tab" & i)
-        TabControl1.SelectTab(i - 0)
+        TabControl1.SelectTab(i)
         Sapphire.Name = "Sapphire"
         AddHandler Sapphire.DocumentCompleted, AddressOf Me.Sapphire
         Sapphire.Dock = DockStyle.Fill
