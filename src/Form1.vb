@@ -370,8 +370,8 @@ Public Class Form1
     End Sub
 
     Private Sub ComboBox1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox1.KeyPress
-        ' 13 is the Enter key. The same address rule as Button1 is applied here.
-        If Asc(e.KeyChar) = 13 Then
+        ' Enter types a carriage return. The same address rule as Button1 is applied here.
+        If e.KeyChar = ControlChars.Cr Then
             If Me.ComboBox1.Text.StartsWith("www.") OrElse Me.ComboBox1.Text.Contains("://") Then
                 CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate(Me.ComboBox1.Text)
             Else
@@ -383,7 +383,7 @@ Public Class Form1
     End Sub
 
     Private Sub ComboBox2_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox2.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If e.KeyChar = ControlChars.Cr Then
             If Me.RadioButton1.Checked = True Then
                 CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.google.com/search?hl=en&q=" & Uri.EscapeDataString(Me.ComboBox2.Text) & "&btnG=Google+Search&meta=")
             End If
