@@ -47,8 +47,9 @@ Public Class Form1
     ''' </summary>
     Private Sub Sapphire(ByVal Sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs)
         'When a Website is Visited..
-        CType(Sender, WebBrowser).Parent.Text = CType(Sender, WebBrowser).DocumentTitle
-        If CType(Sender, WebBrowser).Parent IsNot Me.TabControl1.SelectedTab OrElse e.Url <> CType(Sender, WebBrowser).Url Then Return
+        Dim browser As WebBrowser = CType(Sender, WebBrowser)
+        browser.Parent.Text = browser.DocumentTitle
+        If browser.Parent IsNot Me.TabControl1.SelectedTab OrElse e.Url <> browser.Url Then Return
         Me.Text = Me.TabControl1.SelectedTab.Text + "- TorroBex"
         ' Keeps the address bar on the loaded address, which is what Button17 saves as the home
         ' page.
